@@ -77,6 +77,8 @@ Public Class Dia_TenKey
 
         ' InitializeComponent() 呼び出しの後で初期化を追加します。
 
+        'ボタンにフォーカスがあっても F1・F12・Esc を Dia_TenKey_KeyDown で受け取ります
+        Me.KeyPreview = True
         m_Local.dblNum = 0
         m_Local.bln確定 = False
     End Sub

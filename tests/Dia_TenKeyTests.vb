@@ -70,6 +70,21 @@ Public Class Dia_TenKeyTests
         Assert.Equal(0.0, dia.Num)
         Assert.True(dia.IsDisposed)
     End Sub
+
+    <Theory>
+    <InlineData(Keys.F1, True, 18.0)>
+    <InlineData(Keys.F12, False, 0.0)>
+    <InlineData(Keys.Escape, False, 0.0)>
+    Public Sub ボタンにフォーカスがあってもF1で選択_F12とEscで閉じる(ByVal key As Keys, ByVal blnKakutei As Boolean, ByVal dblNum As Double)
+        Dim dia As Dia_TenKey = 開く(Dia_TenKey.TENKEY_TYPE.整数7桁)
+        押す(dia, "btn_1", "btn_8")
+        'フォーカスのあるコントロールに、キーを押したときと同じ WM_KEYDOWN を渡します
+        Dim msg As Message = Message.Create(dia.ActiveControl.Handle, &H100, New IntPtr(key), IntPtr.Zero)
+        dia.ActiveControl.WindowTarget.OnMessage(msg)
+        Assert.Equal(blnKakutei, dia.確定)
+        Assert.Equal(dblNum, dia.Num)
+        Assert.True(dia.IsDisposed)
+    End Sub
 #End Region
 
 #Region "入力の規則"
