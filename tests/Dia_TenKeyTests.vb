@@ -18,8 +18,8 @@ Public Class Dia_TenKeyTests
         Next
     End Sub
 
-    Private Shared Function 入力値(ByVal dia As Dia_TenKey) As String
-        Return CType(dia.Controls.Find("cha_Num", True)(0), GrapeCity.Win.Input.CharMask).Value
+    Private Shared Function 入力欄(ByVal dia As Dia_TenKey) As GrapeCity.Win.Input.CharMask
+        Return CType(dia.Controls.Find("cha_Num", True)(0), GrapeCity.Win.Input.CharMask)
     End Function
 #End Region
 
@@ -30,7 +30,7 @@ Public Class Dia_TenKeyTests
         Assert.Equal("テンキーパネル - テスト", dia.Text)
         Assert.Equal("数字を入力して、【選択(F1)】ボタンをクリックしてください", dia.Controls.Find("lbl_Message", True)(0).Text)
         Assert.Equal(".", dia.Controls.Find("btn_00", True)(0).Text)
-        Assert.Equal(5, CType(dia.Controls.Find("cha_Num", True)(0), GrapeCity.Win.Input.CharMask).CharBoxes.Count)
+        Assert.Equal(5, 入力欄(dia).CharBoxes.Count)
         dia.Close()
     End Sub
 
@@ -38,7 +38,7 @@ Public Class Dia_TenKeyTests
     Public Sub 整数7桁で1_2_00を選択すると1200で確定して閉じる()
         Dim dia As Dia_TenKey = 開く(Dia_TenKey.TENKEY_TYPE.整数7桁)
         押す(dia, "btn_1", "btn_2", "btn_00")
-        Assert.Equal("1200", 入力値(dia))
+        Assert.Equal("1200", 入力欄(dia).Value)
         押す(dia, "btn_選択")
         Assert.True(dia.確定)
         Assert.Equal(1200.0, dia.Num)
@@ -57,7 +57,7 @@ Public Class Dia_TenKeyTests
     Public Sub クリアで0になり小数点を再び入力できる()
         Dim dia As Dia_TenKey = 開く(Dia_TenKey.TENKEY_TYPE.小数1桁)
         押す(dia, "btn_1", "btn_00", "btn_3", "btn_Clr")
-        Assert.Equal("0", 入力値(dia))
+        Assert.Equal("0", 入力欄(dia).Value)
         押す(dia, "btn_2", "btn_00", "btn_5", "btn_選択")
         Assert.Equal(2.5, dia.Num)
     End Sub
@@ -92,7 +92,7 @@ Public Class Dia_TenKeyTests
     Public Sub 整数7桁は8桁目を受け付けない()
         Dim dia As Dia_TenKey = 開く(Dia_TenKey.TENKEY_TYPE.整数7桁)
         押す(dia, "btn_1", "btn_2", "btn_3", "btn_4", "btn_5", "btn_6", "btn_7", "btn_8")
-        Assert.Equal("1234567", 入力値(dia))
+        Assert.Equal("1234567", 入力欄(dia).Value)
         dia.Close()
     End Sub
 #End Region

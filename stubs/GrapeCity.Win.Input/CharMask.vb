@@ -48,10 +48,17 @@ Public Class CharMask
             Return m_Value
         End Get
         Set(ByVal value As String)
-            If value.Length > m_CharBoxes.OfType(Of InputBox)().Count() Then Exit Property
+            If value.Length > InputBoxCount Then Exit Property
             m_Value = value
             Invalidate()
         End Set
+    End Property
+
+    ''' <summary>InputBox の数（Value の最大文字数）</summary>
+    Private ReadOnly Property InputBoxCount() As Integer
+        Get
+            Return m_CharBoxes.OfType(Of InputBox)().Count()
+        End Get
     End Property
 #End Region
 
@@ -75,7 +82,7 @@ Public Class CharMask
         Dim x As Integer = (ClientSize.Width - widths.Sum()) * CharBoxHAlign \ 2
         Dim y As Integer = (ClientSize.Height - height) * CharBoxVAlign \ 2
         '右詰めなら、値の最後の文字が最後の InputBox に入ります
-        Dim index As Integer = If(InputDirection = CharMaskInputDirection.RightToLeft, m_Value.Length - m_CharBoxes.OfType(Of InputBox)().Count(), 0)
+        Dim index As Integer = If(InputDirection = CharMaskInputDirection.RightToLeft, m_Value.Length - InputBoxCount, 0)
         For i As Integer = 0 To m_CharBoxes.Count - 1
             Dim rect As New Rectangle(x, y, widths(i), height)
             Dim text As String
