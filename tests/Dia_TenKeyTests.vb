@@ -23,7 +23,7 @@ Public Class Dia_TenKeyTests
     End Function
 #End Region
 
-#Region "ジョブ"
+#Region "呼び出し側の操作"
     <Fact>
     Public Sub 開くとタイトルとメッセージと小数1桁の配置が設定される()
         Dim dia As Dia_TenKey = 開く(Dia_TenKey.TENKEY_TYPE.小数1桁)
